@@ -1,0 +1,66 @@
+Partial Class RalbeRelCalculator
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Pressure As System.Windows.Forms.TextBox
+    Friend WithEvents ONComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents AbrFlowLabel As System.Windows.Forms.Label
+    Friend WithEvents AbrLabel As System.Windows.Forms.Label
+    Friend WithEvents Abrasive As System.Windows.Forms.TextBox
+    Friend WithEvents length1 As System.Windows.Forms.Label
+    Friend WithEvents CurrentPowerLabel As System.Windows.Forms.Label
+    Friend WithEvents OrificeNumberComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Nozzle As System.Windows.Forms.Label
+    Friend WithEvents Orifice As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents CuttingFeedrate4 As System.Windows.Forms.Label
+    Friend WithEvents CuttingFeedrate3 As System.Windows.Forms.Label
+    Friend WithEvents CuttingFeedrate2 As System.Windows.Forms.Label
+    Friend WithEvents CuttingFeedrate1 As System.Windows.Forms.Label
+    Friend WithEvents FRLabel5 As System.Windows.Forms.Label
+    Friend WithEvents FRLabel4 As System.Windows.Forms.Label
+    Friend WithEvents FRLabel3 As System.Windows.Forms.Label
+    Friend WithEvents FRLabel2 As System.Windows.Forms.Label
+    Friend WithEvents FRLabel1 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents CuttingFeedrate5 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents length2 As System.Windows.Forms.Label
+    Friend WithEvents Thickness As System.Windows.Forms.TextBox
+    Friend WithEvents MachIndex As System.Windows.Forms.Label
+    Friend WithEvents MatType As System.Windows.Forms.ComboBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents LandO As System.Windows.Forms.Label
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents AbrasiveCost As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents WaterCost As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents EnergyCost As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents NozzlePower As System.Windows.Forms.Label
+    Friend WithEvents NozzlePowerLabel As System.Windows.Forms.Label
+    Friend WithEvents CostPerHour As System.Windows.Forms.Label
+    Friend WithEvents InchesPerHour As System.Windows.Forms.Label
+    Friend WithEvents CostPerInch As System.Windows.Forms.Label
+    Friend WithEvents RPCost As System.Windows.Forms.Label
+    Friend WithEvents CuttingWaterGPM As System.Windows.Forms.Label
+    Friend WithEvents CostPerHourLabel As System.Windows.Forms.Label
+
+End Class
