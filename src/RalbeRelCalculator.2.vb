@@ -68,7 +68,7 @@ Partial Public Class RalbeRelCalculator
     ''' <summary>
     ''' Splits the orifice/nozzle text, checks both sizes and writes a suggested abrasive flow.
     ''' </summary>
-    Private Sub ONComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ONComboBox.SelectedIndexChanged
+    Private Sub ONComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ONComboBox.SelectedIndexChanged, ONComboBox.Leave
 
         Dim MaxLength As Integer
         Dim count As Integer

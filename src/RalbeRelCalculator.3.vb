@@ -6,9 +6,9 @@ Partial Public Class RalbeRelCalculator
     Private Sub USDollar_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles USDollar.CheckedChanged
         'All the following happens if the user wants to use US Dollars as the Common Standard
         If USDollar.Checked = True Then
-            USDollarsToolStripMenuItem1.Checked = True                  ' Check US Dollar menu item
-            OtherToolStripMenuItem1.Checked = False                     ' Uncheck 'Other' menu item
-            CurrencyStatus1.Text = "US Dollar"                          ' change text on status bar
+            USDollarsToolStripMenuItem.Checked = True                  ' Check US Dollar menu item
+            OtherToolStripMenuItem.Checked = False                     ' Uncheck 'Other' menu item
+            CurrencyStatus.Text = "US Dollar"                          ' change text on status bar
             Dim OldConvRt, NewConvRt, RelativeConvRt As Decimal
             ' Rate text is read as "1:x": the first two characters are dropped and the rest goes
             ' to Val. So "1:0.8" gives 0.8. Text shorter than two characters makes Strings.Right
@@ -58,9 +58,9 @@ Partial Public Class RalbeRelCalculator
     End Sub
     Private Sub OtherCurrency_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OtherCurrency.CheckedChanged
         If OtherCurrency.Checked = True Then
-            USDollarsToolStripMenuItem1.Checked = False                     ' Uncheck US Dollar menu item
-            OtherToolStripMenuItem1.Checked = True                          ' Check 'Other' menu item
-            CurrencyStatus1.Text = OtherCurrency.Text                   ' change text on status bar
+            USDollarsToolStripMenuItem.Checked = False                     ' Uncheck US Dollar menu item
+            OtherToolStripMenuItem.Checked = True                          ' Check 'Other' menu item
+            CurrencyStatus.Text = OtherCurrency.Text                   ' change text on status bar
             Dim OldConvRt, NewConvRt, RelativeConvRt As Decimal
             With Me
                 OldConvRt = Strings.Right(.PrevCnvRt.Text, Strings.Len(.PrevCnvRt.Text) - 2) ' Get Old number for conversion rate
@@ -143,22 +143,22 @@ Partial Public Class RalbeRelCalculator
     End Sub
     Private Sub English_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles English.CheckedChanged
         If English.Checked = True Then
-            EnglishToolStripMenuItem3.Checked = True
-            MetricToolStripMenuItem2.Checked = False
-            MeasureStatus1.Text = "English"
+            EnglishToolStripMenuItem.Checked = True
+            MetricToolStripMenuItem.Checked = False
+            MeasureStatus.Text = "English"
             Call ChangeToEnglish()
         End If
     End Sub
     Private Sub Metric_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Metric.CheckedChanged
         If Metric.Checked = True Then
-            EnglishToolStripMenuItem3.Checked = False
-            MetricToolStripMenuItem2.Checked = True
-            MeasureStatus1.Text = "Metric"
+            EnglishToolStripMenuItem.Checked = False
+            MetricToolStripMenuItem.Checked = True
+            MeasureStatus.Text = "Metric"
             Call ChangeToMetric()
         End If
     End Sub
     Private Sub OtherCurrency_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OtherCurrency.TextChanged
-        CurrencyStatus1.Text = OtherCurrency.Text
+        CurrencyStatus.Text = OtherCurrency.Text
     End Sub
     ''' <summary>
     ''' Runs whenever the rate text changes, including when code sets it. It acts only while
@@ -214,11 +214,11 @@ Partial Public Class RalbeRelCalculator
         If NotePad.Visible = False Then
             Me.Width = Panel6.Left + Panel6.Width + panelwidth
             Me.Height = Panel6.Top + Panel6.Height + panelheight
-            NotepadVisibilityToolStripMenuItem.Checked = False
+            NotesToolStripMenuItem.Checked = False
         Else
             Me.Width = NotePad.Left + NotePad.Width + panelwidth
             Me.Height = NotePad.Top + NotePad.Height + panelheight
-            NotepadVisibilityToolStripMenuItem.Checked = True
+            NotesToolStripMenuItem.Checked = True
         End If
     End Sub
     ''' <summary>
@@ -310,37 +310,40 @@ Partial Public Class RalbeRelCalculator
         End If
     End Sub
     ' The following are used to call the following routines when the user clicks the tool stip items
-    Private Sub EnglishToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EnglishToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnglishToolStripMenuItem.Click
         Call EnglishToolStrip()
     End Sub
-    Private Sub MetricToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MetricToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MetricToolStripMenuItem.Click
         Call MetricToolStrip()
     End Sub
-    Private Sub USDollarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub USDollarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles USDollarsToolStripMenuItem.Click
         Call USDollarsToolStrip()
     End Sub
-    Private Sub OtherToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OtherToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OtherToolStripMenuItem.Click
         Call OtherToolStrip()
     End Sub
-    Private Sub AddCurrencyToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AddCurrencyToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddCurrencyToolStripMenuItem.Click
         Call AddCurrencyToolStrip()
     End Sub
-    Private Sub NotepadVisibilityToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NotepadVisibilityToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotesToolStripMenuItem.Click
         Call NotePadToolStrip()
     End Sub
-    Private Sub FormColorToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormColorToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FormColorToolStripMenuItem.Click
         Call FormColorToolStrip()
     End Sub
-    Private Sub FontandFormPropertiesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FontandFormPropertiesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontToolStripMenuItem1.Click
         Call FontToolStrip()
     End Sub
-    Private Sub HowDoIToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HowDoIToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem1.Click
         Call HelpToolStrip()
     End Sub
-    Private Sub AboutRalbeRelCalculatorToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AboutRalbeRelCalculatorToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutRalbeRelCalculatorToolStripMenuItem.Click
         Call AboutToolStrip()
     End Sub
-    Private Sub CloseToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpacityToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpacityToolStripMenuItem1.Click
+        Call OpacityToolStrip()
+    End Sub
+    Private Sub CloseToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click
         Me.Close()
     End Sub
     Private Sub OverrideToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OverrideToolStripMenuItem1.Click
@@ -422,7 +425,7 @@ Partial Public Class RalbeRelCalculator
     Private Sub SaveNotesToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveNotesToolStripMenuItem5.Click
         Call SaveSettings(2)
     End Sub
-    Private Sub SaveCustomizedFormToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SaveCustomizedFormToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
         Call SaveSettings(3)
     End Sub
     Private Sub SaveAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAllToolStripMenuItem.Click
@@ -456,7 +459,7 @@ Partial Public Class RalbeRelCalculator
             time = time & ("{ENTER}") & .CurrentPowerLabel.Text & " = " & .CurrentHP.Text
             ' If neither currency option is checked, no currency heading is written.
             If .OtherCurrency.Checked = True Then
-                time = time & ("{ENTER 2}Costs - ") & OtherToolStripMenuItem1.Text
+                time = time & ("{ENTER 2}Costs - ") & OtherToolStripMenuItem.Text
             ElseIf .USDollar.Checked = True Then
                 time = time & ("{ENTER 2}Costs - US Dollars")
             End If

@@ -265,4 +265,260 @@ Partial Public Class RalbeRelCalculator
         UpdateCosts()
     End Sub
 
+    Private Sub MatType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MatType.SelectedIndexChanged
+        ' Machinability holds each material's index in step with MatType. A revert clears the
+        ' list first, which leaves no material to read.
+        If MatType.SelectedIndex < 0 Then Exit Sub
+        MachIndex.Text = Machinability.Items(MatType.SelectedIndex)
+        Formulas()
+    End Sub
+
+    ''' <summary>
+    ''' The five quality buttons, Poor to Excellent, in the order of CuttingFeedrate1 to 5.
+    ''' </summary>
+    Private Function Qualities() As RadioButton()
+        Return New RadioButton() {Poor, Fair, Average, Good, Excellent}
+    End Function
+
+    ''' <summary>
+    ''' Fills the cost panel from the rates in the Costs window, money rounded to two decimals.
+    ''' The length unit and the currency are those shown.
+    ''' </summary>
+    Public Sub UpdateCosts()
+        Dim FeedRates() As Label = {CuttingFeedrate1, CuttingFeedrate2, CuttingFeedrate3, CuttingFeedrate4, CuttingFeedrate5}
+        Dim Quality As Integer = Array.FindIndex(Qualities(), Function(q) q.Checked)
+        Dim PumpKW, PerHour As Decimal
+
+        ' The pump rating is in HP in English units and in kW in metric.
+        PumpKW = Val(CurrentHP.Text)
+        If English.Checked = True Then PumpKW = PumpKW * 0.745699871582
+        With Costs
+            RPCost.Text = Roundto2Dec(Val(.PumpRP.Text) + Val(.HeadRP.Text))
+            EnergyCost.Text = Roundto2Dec(PumpKW * Val(.Energy.Text))
+            WaterCost.Text = Roundto2Dec((Val(CuttingWaterGPM.Text) + Val(.PumpGPM.Text)) * 60 * Val(.WaterCost.Text))
+            AbrasiveCost.Text = Roundto2Dec(Val(Abrasive.Text) * 60 * Val(.Abrasive.Text))
+            LandO.Text = Roundto2Dec(Val(.LandO.Text))
+        End With
+        CostPerHour.Text = Roundto2Dec(Val(RPCost.Text) + Val(EnergyCost.Text) + Val(WaterCost.Text) + Val(AbrasiveCost.Text) + Val(LandO.Text))
+
+        If Quality >= 0 Then PerHour = Val(FeedRates(Quality).Text) * 60
+        InchesPerHour.Text = Roundto2Dec(PerHour)
+        If PerHour = 0 Then
+            CostPerInch.Text = 0
+        Else
+            CostPerInch.Text = Roundto2Dec(Val(CostPerHour.Text) / PerHour)
+        End If
+    End Sub
+
+    Public Sub ChangeToEnglish()
+        Call ChangeUnits(False)
+    End Sub
+
+    Public Sub ChangeToMetric()
+        Call ChangeUnits(True)
+    End Sub
+
+    ''' <summary>
+    ''' Converts the values on screen once, when the unit shown in length1 is not the one asked
+    ''' for, then writes every caption in that unit and the currency in use and recalculates.
+    ''' </summary>
+    Private Sub ChangeUnits(ByVal ToMetric As Boolean)
+        Dim Units(), Pumps() As String
+        Dim Way As Integer ' 1 converts English values to metric, -1 metric to English
+        Dim Currency As String = " (" & CurrencyStatus.Text & ")"
+        If ToMetric = True Then
+            Units = New String() {"mm", "bar", "kg/min", "L/min", "kW", "L", "kg"}
+            Pumps = New String() {"22.4", "37.3", "55.9", "74.6", "111.9"}
+            Way = 1
+        Else
+            Units = New String() {"in", "psi", "lb/min", "GPM", "HP", "gal", "lb"}
+            Pumps = New String() {"30", "50", "75", "100", "150"}
+            Way = -1
+        End If
+
+        If length1.Text <> Units(0) Then
+            ' The pair writes a suggested abrasive when it changes, so the flow is read first and
+            ' written after it.
+            Dim Flow As String = Abrasive.Text
+            Thickness.Text = ConvertUnit(Thickness.Text, 25.4 ^ Way)
+            For i = 0 To ONComboBox.Items.Count - 1
+                ONComboBox.Items(i) = ConvertPair(ONComboBox.Items(i), 25.4 ^ Way)
+            Next
+            ONComboBox.Text = ConvertPair(ONComboBox.Text, 25.4 ^ Way)
+            Abrasive.Text = ConvertUnit(Flow, 0.45359237 ^ Way)
+            Pressure.Text = ConvertUnit(Pressure.Text, 0.068947572932 ^ Way)
+            ' One decimal in kW and none in HP, so the pump ratings come back as they were.
+            CurrentHP.Text = Math.Round(Val(CurrentHP.Text) * 0.745699871582 ^ Way, (Way + 1) \ 2)
+            With Costs
+                .WaterCost.Text = ConvertUnit(.WaterCost.Text, 3.785411784 ^ -Way)
+                .WaterCost1.Text = ConvertUnit(.WaterCost1.Text, 3.785411784 ^ -Way)
+                .Abrasive.Text = ConvertUnit(.Abrasive.Text, 0.45359237 ^ -Way)
+                .Abrasive1.Text = ConvertUnit(.Abrasive1.Text, 0.45359237 ^ -Way)
+                .PumpGPM.Text = ConvertUnit(.PumpGPM.Text, 3.785411784 ^ Way)
+                .PumpGPM1.Text = ConvertUnit(.PumpGPM1.Text, 3.785411784 ^ Way)
+            End With
+        End If
+
+        length1.Text = Units(0)
+        length2.Text = Units(0)
+        PressureLabel.Text = Units(1)
+        AbrFlowLabel.Text = Units(2)
+        For Each FRLabel As Label In New Label() {FRLabel1, FRLabel2, FRLabel3, FRLabel4, FRLabel5}
+            FRLabel.Text = Units(0) & "/min"
+        Next
+        CuttingWaterLabel.Text = "Cutting Water (" & Units(3) & ")"
+        NozzlePowerLabel.Text = "Nozzle Power (" & Units(4) & ")"
+        CurrentPowerLabel.Text = "Pump Power (" & Units(4) & ")"
+        InchesPerHourLabel.Text = Replace(Units(0), "in", "inch") & " / Hour"
+        CostPerInchLabel.Text = "Cost / " & Replace(Units(0), "in", "inch") & Currency
+        CostPerHourLabel.Text = "Cost / Hour" & Currency
+        Label43.Text = "Hourly Costs" & Currency
+        With Costs
+            .WaterCostLabel.Text = "Water (per " & Units(5) & ")"
+            .AbrasiveLabel.Text = "Abrasive (per " & Units(6) & ")"
+            .PumpGPMLabel.Text = "Pump Water (" & Units(3) & ")"
+            .PumpLabel.Text = "Pump (" & Units(4) & ")"
+            .Pump.Items.Clear()
+            .Pump.Items.AddRange(Pumps)
+        End With
+        Call Formulas()
+    End Sub
+
+    Private Function ConvertUnit(ByVal Value As String, ByVal Factor As Double) As String
+        Return Math.Round(Val(Value) * Factor, 4)
+    End Function
+
+    ''' <summary>
+    ''' Converts both sizes of an orifice/nozzle pair; text that is not a pair is left as it is.
+    ''' </summary>
+    Private Function ConvertPair(ByVal Pair As String, ByVal Factor As Double) As String
+        Dim Sizes() As String = Split(Pair, "/")
+        If UBound(Sizes) <> 1 Then Return Pair
+        Return ConvertUnit(Sizes(0), Factor) & "/" & ConvertUnit(Sizes(1), Factor)
+    End Function
+
+    Private Function JoinItems(ByVal List As ComboBox) As String
+        Dim Items(List.Items.Count - 1) As String
+        List.Items.CopyTo(Items, 0)
+        Return Join(Items, vbTab)
+    End Function
+
+    ''' <summary>
+    ''' Saves to My.Settings: 1 the inputs, 2 the notes, 3 the customized form, 0 all.
+    ''' </summary>
+    Public Sub SaveSettings(ByVal Part As Integer)
+        With My.Settings
+            If Part = 0 Or Part = 1 Then
+                .Materials = JoinItems(MatType)
+                .Machinabilities = JoinItems(Machinability)
+                .Material = MatType.SelectedIndex
+                .Thickness = Thickness.Text
+                .OrificeNozzle = ONComboBox.Text
+                .Pressure = Pressure.Text
+                .Abrasive = Abrasive.Text
+                .Orifices = OrificeNumberComboBox.Text
+                .Quality = Array.FindIndex(Qualities(), Function(q) q.Checked)
+                .Metric = Metric.Checked
+                .OtherCurrency = OtherCurrency.Checked
+                .CurrencyName = OtherCurrency.Text
+                .OCCnvRt = OCCnvRt.Text
+                .CurrentCnvRt = CurrentCnvRt.Text
+                .CurrentHP = CurrentHP.Text
+                .PumpRP = Costs.PumpRP.Text
+                .HeadRP = Costs.HeadRP.Text
+                .LandO = Costs.LandO.Text
+                .Energy = Costs.Energy.Text
+                .WaterRate = Costs.WaterCost.Text
+                .AbrasiveRate = Costs.Abrasive.Text
+                .PumpGPM = Costs.PumpGPM.Text
+            End If
+            If Part = 0 Or Part = 2 Then
+                .NotePad = NotePad.Text
+            End If
+            If Part = 0 Or Part = 3 Then
+                .BackColor = Me.BackColor
+                .Font = Me.Font
+                .Opacity = Me.Opacity
+                .NotesShown = NotePad.Visible
+            End If
+            .Save()
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' Puts the saved values back, with the same codes as SaveSettings, and recalculates.
+    ''' </summary>
+    Public Sub RevertToSaved(ByVal Part As Integer)
+        With My.Settings
+            If Part = 0 Or Part = 1 Then
+                ' The units come first, since a change of units converts the values on screen.
+                If .Metric = True Then MetricToolStrip() Else EnglishToolStrip()
+                ' The rates are set before the currency is chosen, so its handlers convert the
+                ' costs by 1; the saved costs are written after it.
+                OtherCurrency.Text = .CurrencyName
+                OtherToolStripMenuItem.Text = .CurrencyName
+                PrevCnvRt.Text = .CurrentCnvRt
+                CurrentCnvRt.Text = .CurrentCnvRt
+                OCCnvRt.Text = .OCCnvRt
+                If .OtherCurrency = True Then OtherToolStrip() Else USDollarsToolStrip()
+                Costs.PumpRP.Text = .PumpRP
+                Costs.HeadRP.Text = .HeadRP
+                Costs.LandO.Text = .LandO
+                Costs.Energy.Text = .Energy
+                Costs.WaterCost.Text = .WaterRate
+                Costs.Abrasive.Text = .AbrasiveRate
+                Costs.PumpGPM.Text = .PumpGPM
+                Costs.KeepValues()
+                CurrentHP.Text = .CurrentHP
+
+                MatType.Items.Clear()
+                Machinability.Items.Clear()
+                MatType.Items.AddRange(Split(.Materials, vbTab))
+                Machinability.Items.AddRange(Split(.Machinabilities, vbTab))
+                MatType.SelectedIndex = .Material
+                Thickness.Text = .Thickness
+                ' A typed pair raises no SelectedIndexChanged, and the pair writes a suggested
+                ' abrasive, so the saved abrasive comes after it.
+                ONComboBox.Text = .OrificeNozzle
+                ONComboBox_SelectedIndexChanged(ONComboBox, EventArgs.Empty)
+                Abrasive.Text = .Abrasive
+                Pressure.Text = .Pressure
+                OrificeNumberComboBox.Text = .Orifices
+                InvokeOnClick(Qualities()(.Quality), EventArgs.Empty)
+                ' Writes the captions with the currency now in use, and recalculates.
+                If Metric.Checked = True Then ChangeToMetric() Else ChangeToEnglish()
+            End If
+            If Part = 0 Or Part = 2 Then
+                NotePad.Text = .NotePad
+            End If
+            If Part = 0 Or Part = 3 Then
+                Me.BackColor = .BackColor
+                AddChangeCurrency.BackColor = .BackColor
+                AddMaterial.BackColor = .BackColor
+                Costs.BackColor = .BackColor
+                FontDialog1.Font = .Font
+                FontChange(0)
+                Me.Opacity = .Opacity
+                NotePad.Visible = .NotesShown
+            End If
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' 1 shows FontDialog1 and applies the chosen font on OK; 0 applies FontDialog1.Font as it
+    ''' is (its Apply button). The font goes to the same forms as the form colour.
+    ''' </summary>
+    Public Sub FontChange(ByVal Choose As Integer)
+        With FontDialog1
+            If Choose = 1 Then
+                .Font = Me.Font
+                If .ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+            End If
+            Me.Font = .Font
+            AddChangeCurrency.Font = .Font
+            AddMaterial.Font = .Font
+            Costs.Font = .Font
+        End With
+    End Sub
+
 End Class

@@ -1,0 +1,7 @@
+Public Class MoreInfo
+
+    Private Sub CloseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton.Click
+        Me.Close()
+    End Sub
+
+End Class
