@@ -7,7 +7,7 @@ Partial Class AddMaterial
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Index As System.Windows.Forms.TextBox
     Friend WithEvents Message As System.Windows.Forms.Label
-    Friend WithEvents Add As System.Windows.Forms.Button
+    Friend WithEvents AddButton As System.Windows.Forms.Button
     Friend WithEvents Cancel As System.Windows.Forms.Button
 
     'Required by the Windows Form Designer
@@ -18,7 +18,7 @@ Partial Class AddMaterial
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Index = New System.Windows.Forms.TextBox()
         Me.Message = New System.Windows.Forms.Label()
-        Me.Add = New System.Windows.Forms.Button()
+        Me.AddButton = New System.Windows.Forms.Button()
         Me.Cancel = New System.Windows.Forms.Button()
         '
         'Label1
@@ -51,11 +51,11 @@ Partial Class AddMaterial
         Me.Message.Text = "Enter a name and an index above 0."
         Me.Message.Visible = False
         '
-        'Add
+        'AddButton
         '
-        Me.Add.Location = New System.Drawing.Point(110, 95)
-        Me.Add.Size = New System.Drawing.Size(80, 25)
-        Me.Add.Text = "Add"
+        Me.AddButton.Location = New System.Drawing.Point(110, 95)
+        Me.AddButton.Size = New System.Drawing.Size(80, 25)
+        Me.AddButton.Text = "Add"
         '
         'Cancel
         '
@@ -65,10 +65,10 @@ Partial Class AddMaterial
         '
         'AddMaterial
         '
-        Me.AcceptButton = Me.Add
+        Me.AcceptButton = Me.AddButton
         Me.CancelButton = Me.Cancel
         Me.ClientSize = New System.Drawing.Size(300, 132)
-        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label1, Me.MaterialName, Me.Label2, Me.Index, Me.Message, Me.Add, Me.Cancel})
+        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label1, Me.MaterialName, Me.Label2, Me.Index, Me.Message, Me.AddButton, Me.Cancel})
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Add Material"

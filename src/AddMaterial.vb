@@ -4,7 +4,7 @@ Public Class AddMaterial
     ''' Adds the material with its machinability index to the main window's list and selects it.
     ''' An empty name, or an index that is not a number above 0, is refused.
     ''' </summary>
-    Private Sub Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Add.Click
+    Private Sub AddButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddButton.Click
         If MaterialName.Text = "" OrElse Not IsNumeric(Index.Text) OrElse Val(Index.Text) <= 0 Then
             Message.Visible = True
             Exit Sub
