@@ -338,13 +338,14 @@ Partial Public Class RalbeRelCalculator
 
         If length1.Text <> Units(0) Then
             ' The pair writes a suggested abrasive when it changes, so the flow is read first and
-            ' written after it.
+            ' written after it. A changed list item can change the text too, so it is read first.
             Dim Flow As String = Abrasive.Text
+            Dim Pair As String = ONComboBox.Text
             Thickness.Text = ConvertUnit(Thickness.Text, 25.4 ^ Way)
             For i = 0 To ONComboBox.Items.Count - 1
                 ONComboBox.Items(i) = ConvertPair(ONComboBox.Items(i), 25.4 ^ Way)
             Next
-            ONComboBox.Text = ConvertPair(ONComboBox.Text, 25.4 ^ Way)
+            ONComboBox.Text = ConvertPair(Pair, 25.4 ^ Way)
             Abrasive.Text = ConvertUnit(Flow, 0.45359237 ^ Way)
             Pressure.Text = ConvertUnit(Pressure.Text, 0.068947572932 ^ Way)
             ' One decimal in kW and none in HP, so the pump ratings come back as they were.
@@ -384,8 +385,12 @@ Partial Public Class RalbeRelCalculator
         Call Formulas()
     End Sub
 
+    ''' <summary>
+    ''' Converts a value to eight significant digits, so that converting it back gives the value
+    ''' typed.
+    ''' </summary>
     Private Function ConvertUnit(ByVal Value As String, ByVal Factor As Double) As String
-        Return Math.Round(Val(Value) * Factor, 4)
+        Return CDbl(Format(Val(Value) * Factor, "G8"))
     End Function
 
     ''' <summary>
