@@ -1,5 +1,3 @@
-Imports BradaRa.My
-
 Public Class CostTests
 
     Private Sub SetRates(ByVal Form As Costs, ParamArray Rates() As String)

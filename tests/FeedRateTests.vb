@@ -106,7 +106,7 @@ Public Class FeedRateTests
     Sub AddMaterialAddsAndSelectsItOrRefusesAnEmptyName()
         Dim W = ReferenceWindow()
         Raise(W.Button1)
-        Dim Form = BradaRa.My.MyProject.Forms.AddMaterial
+        Dim Form = MyProject.Forms.AddMaterial
         Dim Count = W.MatType.Items.Count
         Form.Index.Text = "2"
         Raise(Form.AddButton)
@@ -133,10 +133,10 @@ Public Class FeedRateTests
         Assert.Equal(Val(W.CuttingFeedrate5.Text) * 60, Val(W.InchesPerHour.Text), 2)
         Dim Mouse As New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)
         Raise(W.PictureBox6, "OnMouseDown", Mouse)
-        Assert.True(BradaRa.My.MyProject.Forms.IQZoom.Visible)
-        Assert.NotNull(BradaRa.My.MyProject.Forms.IQZoom.BackgroundImage)
+        Assert.True(MyProject.Forms.IQZoom.Visible)
+        Assert.NotNull(MyProject.Forms.IQZoom.BackgroundImage)
         Raise(W.PictureBox6, "OnMouseUp", Mouse)
-        Assert.False(BradaRa.My.MyProject.Forms.IQZoom.Visible)
+        Assert.False(MyProject.Forms.IQZoom.Visible)
     End Sub
 
 End Class

@@ -1,5 +1,3 @@
-Imports BradaRa.My
-
 Public Class InformationTests
 
     <Fact>

@@ -1,5 +1,3 @@
-Imports BradaRa.My
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
