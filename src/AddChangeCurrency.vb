@@ -29,6 +29,12 @@ Public Class AddChangeCurrency
     End Sub
 
     Private Sub Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel.Click
+        ' Add Currency checked the Other menu item on opening; nothing changed, so the menu goes
+        ' back in step with the radio buttons.
+        With RalbeRelCalculator
+            .USDollarsToolStripMenuItem.Checked = .USDollar.Checked
+            .OtherToolStripMenuItem.Checked = .OtherCurrency.Checked
+        End With
         Me.Hide()
     End Sub
 
