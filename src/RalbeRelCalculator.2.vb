@@ -126,11 +126,11 @@ Partial Public Class RalbeRelCalculator
 
             ' The nozzle must be at least 1.5 times the orifice. 0.010/0.030 gives 3 and passes;
             ' 0.020/0.025 gives 1.25 and fails.
-            If Nozzle / Orifice < 1.5 Then
+            If Nozzle < 1.5 * Orifice Then
                 InvalidONCombo.Visible = True
             End If
 
-            If Orifice >= 0.004 And Nozzle / Orifice >= 1.5 And Orifice <= 0.03 Then
+            If Orifice >= 0.004 And Nozzle >= 1.5 * Orifice And Orifice <= 0.03 Then
                 InvalidONCombo.Visible = False
             End If
 

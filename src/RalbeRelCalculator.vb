@@ -145,6 +145,8 @@ Partial Public Class RalbeRelCalculator
                 MachIndex = Val(.CurrentHP.Text)
             End If
         End With
+        ' A zero orifice or nozzle is flagged by InvalidONCombo and would divide by zero below.
+        If orifice = 0 Or Nozzle = 0 Then Exit Sub
 
         With Me
             ' Thickness1 must hold inches of at least 0.06 because the formulas below read it. For
@@ -175,7 +177,7 @@ Partial Public Class RalbeRelCalculator
                 xover = 1 + (k - 1) * (0.4 + (((Val(.Thickness1.Text)) / (1 + (Val(.Thickness1.Text))))))
 
                 ' This is orifice^0.45. The orifice and nozzle sizes must be above zero for the
-                ' logarithms here and at 176.
+                ' logarithms here and in StandOFFlog.
                 Taper = Math.Exp((0.45 * Math.Log(orifice)))
 
                 V8 = 1 + (Abrasive / (2000 * Math.Sqrt(Pressure / 1000) * (Nozzle ^ 2) * Taper))

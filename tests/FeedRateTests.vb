@@ -69,6 +69,10 @@ Public Class FeedRateTests
         Assert.Equal("1", W.Abrasive.Text) ' 0.012^1.71 × 1972.5 − 0.01 ≈ 1.01
         Assert.NotEqual(Before, W.CuttingFeedrate1.Text)
         Assert.False(W.InvalidONCombo.Visible)
+        W.ONComboBox.Text = "0.010" ' no slash, so the orifice reads as 0
+        Raise(W.ONComboBox, "OnLeave")
+        Assert.True(W.InvalidONCombo.Visible)
+        Assert.Equal("0", W.Abrasive.Text)
         W.ONComboBox.Text = "0.020/0.025"
         Raise(W.ONComboBox, "OnLeave")
         Assert.True(W.InvalidONCombo.Visible)
