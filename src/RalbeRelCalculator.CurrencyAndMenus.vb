@@ -15,8 +15,7 @@ Partial Public Class RalbeRelCalculator
             ' throw.
             OldConvRt = Strings.Right(PrevCnvRt.Text, Strings.Len(PrevCnvRt.Text) - 2) ' Get number for old dollar conv
             OldConvRt = Val(OldConvRt)
-            NewConvRt = "1"                                             ' Get number for new doolar conv
-            NewConvRt = Val(NewConvRt)
+            NewConvRt = 1                                               ' Get number for new doolar conv
             ' Ratio is new rate over old rate. Going from 1:0.8 to dollars gives 1 / 0.8 = 1.25,
             ' so a cost of 8.00 becomes 10.00. An old rate that reads as 0 makes this Decimal
             ' division throw.
@@ -435,7 +434,7 @@ Partial Public Class RalbeRelCalculator
     ''' Builds the report as SendKeys text and types it into a new Notepad window.
     ''' </summary>
     Private Sub PrinttoNotePad()
-        Dim A, i As Integer
+        Dim i As Integer
         Dim time As String
         With Me
             ' In SendKeys text, {ENTER} presses Enter once and {ENTER 2} presses it twice. Any of
@@ -473,7 +472,6 @@ Partial Public Class RalbeRelCalculator
         ' spins until the rounded difference reaches 1, which gives roughly a second for Notepad
         ' to open.
         Dim LoopCount As Integer = DateAndTime.Timer
-        A = 0
         ' i starts at 0, since an Integer defaults to 0.
         Do While i < 1
             i = DateAndTime.Timer - LoopCount

@@ -76,7 +76,6 @@ Partial Public Class RalbeRelCalculator
         Dim Divider As Integer
         Dim Orifice As Decimal
         Dim Nozzle As Decimal
-        Dim HP As Decimal
 
         With Me
             MaxLength = Len(.ONComboBox.Text)
@@ -196,7 +195,6 @@ Partial Public Class RalbeRelCalculator
         Dim DividerCount As Integer
         Dim DecimalCheck As Integer
         Dim UsableMaxLength As Integer
-        Dim FPOS As Integer
 
 
         With Me
@@ -206,7 +204,6 @@ Partial Public Class RalbeRelCalculator
             DividerCount = 0
             UsableMaxLength = 0
             DecimalCheck = 0
-            FPOS = 0
 
             For count = 1 To MaxLength
 
@@ -396,8 +393,6 @@ Partial Public Class RalbeRelCalculator
                 End If
             Else
 
-                Dim ID_1 As Decimal
-                ID_1 = Val(Orifice.Text)
                 Dim StreamsPerSQIN As Decimal
                 ' Metric uses the same factor in kilograms. A 0.04 in nozzle gives 1.12 ×
                 ' 0.45359237 ≈ 0.508, a range of about 0.26 to 1.01.

@@ -44,12 +44,12 @@ Partial Public Class RalbeRelCalculator
         ' values are saved. Otherwise the saved values are restored.
         If My.Settings.HeadRP = "" Then
             For i = 1 To 15
-                SaveSettings(CInt(0))
+                SaveSettings(0)
             Next
 
         Else
             For i = 1 To 15
-                RevertToSaved(CInt(0))
+                RevertToSaved(0)
             Next
 
         End If
@@ -122,7 +122,7 @@ Partial Public Class RalbeRelCalculator
     End Sub
 
     Public Sub Formulas()
-        Dim MachIndex, orifice, Nozzle, Thickness, Pressure, Abrasive As Decimal 'Variables that represent the Values held inside the textboxes
+        Dim orifice, Nozzle, Thickness, Pressure, Abrasive As Decimal 'Variables that represent the Values held inside the textboxes
         Dim ONunits, ONunitsGPM As Decimal
         With Me    'don't think the with Me does anything
 
@@ -135,14 +135,12 @@ Partial Public Class RalbeRelCalculator
                 Thickness = Val(.Thickness.Text) / 25.4
                 Pressure = Val(.Pressure.Text) / 0.068947572932 'psi
                 Abrasive = Val(.Abrasive.Text) / 0.45359237
-                MachIndex = Val(.CurrentHP.Text) / 0.745699871582 'HP
             Else
                 orifice = Val(.Orifice.Text)
                 Nozzle = Val(.Nozzle.Text)
                 Thickness = Val(.Thickness.Text)
                 Pressure = Val(.Pressure.Text)
                 Abrasive = Val(.Abrasive.Text)
-                MachIndex = Val(.CurrentHP.Text)
             End If
         End With
         ' A zero orifice or nozzle is flagged by InvalidONCombo and would divide by zero below.
@@ -152,7 +150,7 @@ Partial Public Class RalbeRelCalculator
             ' Thickness1 must hold inches of at least 0.06 because the formulas below read it. For
             ' example, 1 mm becomes 0.0394 in and is held at 0.06. In inch mode, values from 0.06
             ' up are left as typed.
-            If Thickness * 1 < 0.06 Then
+            If Thickness < 0.06 Then
                 .Thickness1.Text = 0.06
             ElseIf .Metric.Checked = True Then
                 .Thickness1.Text = Thickness
@@ -162,7 +160,6 @@ Partial Public Class RalbeRelCalculator
             For k = 1 To 5
                 Dim xover, V8, Kerf, Taper, Affex As Decimal 'variables that represent the outputted numbers
                 Dim ID, IDlog, StandOFFlog, cfig, FeedRate As Decimal
-                Dim ONnum As Integer
                 '*****FORMULAS*****'
                 ONunits = Val(.OrificeNumberComboBox.Text) * 19.9 * (orifice ^ 2) * (Math.Sqrt(Pressure)) 'GPM
                 ' Water flow and power are written in inch units on every pass, so the metric
@@ -192,19 +189,16 @@ Partial Public Class RalbeRelCalculator
                 StandOFFlog = IDlog + Math.Log((orifice / Nozzle)) * 0.3
 
 
-                ONnum = Val(.OrificeNumberComboBox.Text)
                 cfig = 0.982127632920226D
                 FeedRate = cfig * 2.1E-08 * Val(.MachIndex.Text) * Abrasive * Math.Exp(StandOFFlog) / (xover * Nozzle) 'Feedrate    1in stream
                 ' Together with cfig, this makes an overall factor of about 1.0116.
                 FeedRate = FeedRate * 1.03
-                Dim FeedRate25MM As Decimal
-                FeedRate25MM = FeedRate
 
                 Dim FeedRateForThickness25MM As Decimal
                 ' Below 0.06 in the feed is raised by a factor of 1 + 5 × (0.06 − t) / 0.06, e.g.
                 ' t = 0.03 gives 3.5 times and t = 0 gives 6 times. The base feed still comes from
                 ' Thickness1, which is held at 0.06.
-                FeedRateForThickness25MM = ((5 * (0.06 - (Thickness)) / 0.06) * FeedRate25MM) + FeedRate25MM
+                FeedRateForThickness25MM = ((5 * (0.06 - (Thickness)) / 0.06) * FeedRate) + FeedRate
                 If Thickness < 0.06 Then
                     If k = 1 Then
                         .CuttingFeedrate1.Text = RoundingModule.VarRounding2(FeedRateForThickness25MM)
@@ -222,7 +216,7 @@ Partial Public Class RalbeRelCalculator
 
                     ' Above 6 in the feed is scaled by (6/t)^0.7, e.g. 12 in gives 0.5^0.7 ≈ 0.62.
                     ' Thickness1 is in inches in both unit modes.
-                    If Thickness * 1 > 6 Then
+                    If Thickness > 6 Then
                         Dim Multiplication As Decimal
 
                         Multiplication = (6 / .Thickness1.Text) ^ 0.7
