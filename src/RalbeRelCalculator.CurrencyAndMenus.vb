@@ -435,50 +435,50 @@ Partial Public Class RalbeRelCalculator
     ''' </summary>
     Private Sub PrinttoNotePad()
         Dim i As Integer
-        Dim time As String
+        Dim Report As String
         With Me
             ' In SendKeys text, {ENTER} presses Enter once and {ENTER 2} presses it twice. Any of
             ' + ^ % ~ ( ) { } [ ] inside a field's text is read as a key code rather than typed.
-            time = ("{ENTER}RalbeRel Feed-Rate Calculator") & ("{ENTER 2}Material = ") & .MatType.Text & ("{ENTER}Thickness = ") & .Thickness.Text & " " & .length1.Text
-            time = time & ("{ENTER 2}Orifice/Nozzle = ") & .ONComboBox.Text & " " & .length1.Text & ("{ENTER}Pressure = ") & .Pressure.Text & " " & .PressureLabel.Text & ("{ENTER}Abrasive Flow Rate = ") & .Abrasive.Text & " " & .AbrFlowLabel.Text
+            Report = ("{ENTER}RalbeRel Feed-Rate Calculator") & ("{ENTER 2}Material = ") & .MatType.Text & ("{ENTER}Thickness = ") & .Thickness.Text & " " & .length1.Text
+            Report = Report & ("{ENTER 2}Orifice/Nozzle = ") & .ONComboBox.Text & " " & .length1.Text & ("{ENTER}Pressure = ") & .Pressure.Text & " " & .PressureLabel.Text & ("{ENTER}Abrasive Flow Rate = ") & .Abrasive.Text & " " & .AbrFlowLabel.Text
             ' Only the feed rate for the checked quality is written. If no quality is checked, the
             ' report has no quality or feed-rate line.
             If .Poor.Checked = True Then
-                time = time & ("{ENTER 2}Quality = Poor") & ("{ENTER}Feed-Rate = ") & .CuttingFeedrate1.Text & " " & .FRLabel1.Text
+                Report = Report & ("{ENTER 2}Quality = Poor") & ("{ENTER}Feed-Rate = ") & .CuttingFeedrate1.Text & " " & .FRLabel1.Text
             ElseIf .Fair.Checked = True Then
-                time = time & ("{ENTER 2}Quality = Fair") & ("{ENTER}Feed-Rate = ") & .CuttingFeedrate2.Text & " " & .FRLabel1.Text
+                Report = Report & ("{ENTER 2}Quality = Fair") & ("{ENTER}Feed-Rate = ") & .CuttingFeedrate2.Text & " " & .FRLabel1.Text
             ElseIf .Average.Checked = True Then
-                time = time & ("{ENTER 2}Quality = Average") & ("{ENTER}Feed-Rate = ") & .CuttingFeedrate3.Text & " " & .FRLabel1.Text
+                Report = Report & ("{ENTER 2}Quality = Average") & ("{ENTER}Feed-Rate = ") & .CuttingFeedrate3.Text & " " & .FRLabel1.Text
             ElseIf .Good.Checked = True Then
-                time = time & ("{ENTER 2}Quality = Good") & ("{ENTER}Feed-Rate = ") & .CuttingFeedrate4.Text & " " & .FRLabel1.Text
+                Report = Report & ("{ENTER 2}Quality = Good") & ("{ENTER}Feed-Rate = ") & .CuttingFeedrate4.Text & " " & .FRLabel1.Text
             ElseIf .Excellent.Checked = True Then
-                time = time & ("{ENTER 2}Quality = Excellent") & ("{ENTER}Feed-Rate = ") & .CuttingFeedrate5.Text & " " & .FRLabel1.Text
+                Report = Report & ("{ENTER 2}Quality = Excellent") & ("{ENTER}Feed-Rate = ") & .CuttingFeedrate5.Text & " " & .FRLabel1.Text
             End If
-            time = time & ("{ENTER}Number of Orifices = ") & .OrificeNumberComboBox.Text & ", " & .CuttingWaterLabel.Text & " = " & .CuttingWaterGPM.Text
-            time = time & ("{ENTER}") & .CurrentPowerLabel.Text & " = " & .CurrentHP.Text
+            Report = Report & ("{ENTER}Number of Orifices = ") & .OrificeNumberComboBox.Text & ", " & .CuttingWaterLabel.Text & " = " & .CuttingWaterGPM.Text
+            Report = Report & ("{ENTER}") & .CurrentPowerLabel.Text & " = " & .CurrentHP.Text
             ' If neither currency option is checked, no currency heading is written.
             If .OtherCurrency.Checked = True Then
-                time = time & ("{ENTER 2}Costs - ") & OtherToolStripMenuItem.Text
+                Report = Report & ("{ENTER 2}Costs - ") & OtherToolStripMenuItem.Text
             ElseIf .USDollar.Checked = True Then
-                time = time & ("{ENTER 2}Costs - US Dollars")
+                Report = Report & ("{ENTER 2}Costs - US Dollars")
             End If
-            time = time & ("{ENTER 2}Replacement Parts / Hour = ") & .RPCost.Text & ("{ENTER}Energy Cost / Hour = ") & .EnergyCost.Text & ("{ENTER}Water Cost / Hour = ") & .WaterCost.Text & ("{ENTER}Abrasive Cost / Hour = ") & .AbrasiveCost.Text & ("{ENTER}Labor and Overhead Cost / Hour = ") & .LandO.Text
-            time = time & ("{ENTER 2}") & .CostPerInchLabel.Text & " = " & .CostPerInch.Text & ("{ENTER}") & .InchesPerHourLabel.Text & " = " & .InchesPerHour.Text
-            time = time & ("{ENTER 2}") & .CostPerHourLabel.Text & " = " & .CostPerHour.Text
+            Report = Report & ("{ENTER 2}Replacement Parts / Hour = ") & .RPCost.Text & ("{ENTER}Energy Cost / Hour = ") & .EnergyCost.Text & ("{ENTER}Water Cost / Hour = ") & .WaterCost.Text & ("{ENTER}Abrasive Cost / Hour = ") & .AbrasiveCost.Text & ("{ENTER}Labor and Overhead Cost / Hour = ") & .LandO.Text
+            Report = Report & ("{ENTER 2}") & .CostPerInchLabel.Text & " = " & .CostPerInch.Text & ("{ENTER}") & .InchesPerHourLabel.Text & " = " & .InchesPerHour.Text
+            Report = Report & ("{ENTER 2}") & .CostPerHourLabel.Text & " = " & .CostPerHour.Text
         End With
         ' Shell starts Notepad without waiting for it and returns its process ID for AppActivate.
         Dim ProcessID As Integer = Shell("NotePad.exe", AppWinStyle.NormalFocus, False)
         ' Timer counts seconds since midnight. Both values are stored as Integer, so the loop
         ' spins until the rounded difference reaches 1, which gives roughly a second for Notepad
         ' to open.
-        Dim LoopCount As Integer = DateAndTime.Timer
+        Dim StartTime As Integer = DateAndTime.Timer
         ' i starts at 0, since an Integer defaults to 0.
         Do While i < 1
-            i = DateAndTime.Timer - LoopCount
+            i = DateAndTime.Timer - StartTime
         Loop
         ' The keys go to whichever window has focus, so Notepad is activated first.
         AppActivate(ProcessID)
-        SendKeys.SendWait(time)
+        SendKeys.SendWait(Report)
         ' Notepad is activated again so the font keys reach it after the long text has been sent.
         AppActivate(ProcessID)
         ' Alt+O then F opens Notepad's Format > Font dialog. Tab moves through the font, style and

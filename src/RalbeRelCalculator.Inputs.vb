@@ -194,7 +194,7 @@ Partial Public Class RalbeRelCalculator
         Dim count As Integer
         Dim DividerCount As Integer
         Dim DecimalCheck As Integer
-        Dim UsableMaxLength As Integer
+        Dim SlashPosition As Integer
 
 
         With Me
@@ -202,7 +202,7 @@ Partial Public Class RalbeRelCalculator
             MaxLength = Len(.ONComboBox.Text)
 
             DividerCount = 0
-            UsableMaxLength = 0
+            SlashPosition = 0
             DecimalCheck = 0
 
             For count = 1 To MaxLength
@@ -219,7 +219,7 @@ Partial Public Class RalbeRelCalculator
 
                 If Microsoft.VisualBasic.Right(Microsoft.VisualBasic.Left(.ONComboBox.Text, count), 1) = "/" Then
                     DividerCount = DividerCount + 1
-                    UsableMaxLength = count
+                    SlashPosition = count
                 End If
 
                 If DividerCount > 1 Then
@@ -254,7 +254,7 @@ Partial Public Class RalbeRelCalculator
             DecimalCheck = 0
 
             ' Counts dots only in the nozzle part, after the slash.
-            For count = UsableMaxLength + 1 To MaxLength
+            For count = SlashPosition + 1 To MaxLength
                 If Microsoft.VisualBasic.Right(Microsoft.VisualBasic.Left(.ONComboBox.Text, count), 1) = "." Then
                     DecimalCheck = DecimalCheck + 1
                 End If

@@ -123,7 +123,7 @@ Partial Public Class RalbeRelCalculator
 
     Public Sub Formulas()
         Dim orifice, Nozzle, Thickness, Pressure, Abrasive As Decimal 'Variables that represent the Values held inside the textboxes
-        Dim ONunits, ONunitsGPM As Decimal
+        Dim WaterGPM, NozzleHP As Decimal
         With Me    'don't think the with Me does anything
 
             If .Metric.Checked = True Then
@@ -158,20 +158,20 @@ Partial Public Class RalbeRelCalculator
             '****************************FOR LOOP TO MAKE THE CALCULATIONS
 
             For k = 1 To 5
-                Dim xover, V8, Kerf, Taper, Affex As Decimal 'variables that represent the outputted numbers
+                Dim QualityDivisor, V8, Kerf, Taper, Affex As Decimal 'variables that represent the outputted numbers
                 Dim ID, IDlog, StandOFFlog, cfig, FeedRate As Decimal
                 '*****FORMULAS*****'
-                ONunits = Val(.OrificeNumberComboBox.Text) * 19.9 * (orifice ^ 2) * (Math.Sqrt(Pressure)) 'GPM
+                WaterGPM = Val(.OrificeNumberComboBox.Text) * 19.9 * (orifice ^ 2) * (Math.Sqrt(Pressure)) 'GPM
                 ' Water flow and power are written in inch units on every pass, so the metric
                 ' conversion below is applied once to each final value and never compounds.
-                .CuttingWaterGPM.Text = RoundingModule.Roundto2Dec(ONunits)
-                ONunitsGPM = (ONunits * Pressure) / 1714
-                .NozzlePower.Text = RoundingModule.Roundto2Dec(ONunitsGPM)
+                .CuttingWaterGPM.Text = RoundingModule.Roundto2Dec(WaterGPM)
+                NozzleHP = (WaterGPM * Pressure) / 1714
+                .NozzlePower.Text = RoundingModule.Roundto2Dec(NozzleHP)
 
                 ' Quality divisor: k = 1 gives 1, and each later level adds 0.4 + t/(1+t). For t =
                 ' 1 in, k = 5 gives 1 + 4 × 0.9 = 4.6, so level 5 cuts at 1/4.6 of the level 1
                 ' feed.
-                xover = 1 + (k - 1) * (0.4 + (((Val(.Thickness1.Text)) / (1 + (Val(.Thickness1.Text))))))
+                QualityDivisor = 1 + (k - 1) * (0.4 + (((Val(.Thickness1.Text)) / (1 + (Val(.Thickness1.Text))))))
 
                 ' This is orifice^0.45. The orifice and nozzle sizes must be above zero for the
                 ' logarithms here and in StandOFFlog.
@@ -190,26 +190,26 @@ Partial Public Class RalbeRelCalculator
 
 
                 cfig = 0.982127632920226D
-                FeedRate = cfig * 2.1E-08 * Val(.MachIndex.Text) * Abrasive * Math.Exp(StandOFFlog) / (xover * Nozzle) 'Feedrate    1in stream
+                FeedRate = cfig * 2.1E-08 * Val(.MachIndex.Text) * Abrasive * Math.Exp(StandOFFlog) / (QualityDivisor * Nozzle) 'Feedrate    1in stream
                 ' Together with cfig, this makes an overall factor of about 1.0116.
                 FeedRate = FeedRate * 1.03
 
-                Dim FeedRateForThickness25MM As Decimal
+                Dim ThinFeedRate As Decimal
                 ' Below 0.06 in the feed is raised by a factor of 1 + 5 × (0.06 − t) / 0.06, e.g.
                 ' t = 0.03 gives 3.5 times and t = 0 gives 6 times. The base feed still comes from
                 ' Thickness1, which is held at 0.06.
-                FeedRateForThickness25MM = ((5 * (0.06 - (Thickness)) / 0.06) * FeedRate) + FeedRate
+                ThinFeedRate = ((5 * (0.06 - (Thickness)) / 0.06) * FeedRate) + FeedRate
                 If Thickness < 0.06 Then
                     If k = 1 Then
-                        .CuttingFeedrate1.Text = RoundingModule.VarRounding2(FeedRateForThickness25MM)
+                        .CuttingFeedrate1.Text = RoundingModule.VarRounding2(ThinFeedRate)
                     ElseIf k = 2 Then
-                        .CuttingFeedrate2.Text = RoundingModule.VarRounding2(FeedRateForThickness25MM)
+                        .CuttingFeedrate2.Text = RoundingModule.VarRounding2(ThinFeedRate)
                     ElseIf k = 3 Then
-                        .CuttingFeedrate3.Text = RoundingModule.VarRounding2(FeedRateForThickness25MM)
+                        .CuttingFeedrate3.Text = RoundingModule.VarRounding2(ThinFeedRate)
                     ElseIf k = 4 Then
-                        .CuttingFeedrate4.Text = RoundingModule.VarRounding2(FeedRateForThickness25MM)
+                        .CuttingFeedrate4.Text = RoundingModule.VarRounding2(ThinFeedRate)
                     ElseIf k = 5 Then
-                        .CuttingFeedrate5.Text = RoundingModule.VarRounding2(FeedRateForThickness25MM)
+                        .CuttingFeedrate5.Text = RoundingModule.VarRounding2(ThinFeedRate)
                     End If
 
                 Else
