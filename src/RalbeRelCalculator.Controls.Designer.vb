@@ -48,12 +48,12 @@ Partial Class RalbeRelCalculator
     Friend WithEvents FontDialog1 As System.Windows.Forms.FontDialog
     Friend WithEvents ToolStripDropDownButton2 As System.Windows.Forms.ToolStripDropDownButton
     Friend WithEvents AboutRalbeRelCalculatorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HelpToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CloseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripDropDownButton3 As System.Windows.Forms.ToolStripDropDownButton
-    Friend WithEvents FontToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents WebBrowserToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OpacityToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FontToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WebBrowserToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpacityToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FormColorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
@@ -63,5 +63,5 @@ Partial Class RalbeRelCalculator
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents NotePad As System.Windows.Forms.RichTextBox
     Friend WithEvents NotesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveCustomizedFormToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -309,43 +309,43 @@ Partial Public Class RalbeRelCalculator
         End If
     End Sub
     ' The following are used to call the following routines when the user clicks the tool stip items
-    Private Sub EnglishToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnglishToolStripMenuItem.Click
+    Private Sub EnglishToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnglishToolStripMenuItem.Click
         Call EnglishToolStrip()
     End Sub
-    Private Sub MetricToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MetricToolStripMenuItem.Click
+    Private Sub MetricToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MetricToolStripMenuItem.Click
         Call MetricToolStrip()
     End Sub
-    Private Sub USDollarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles USDollarsToolStripMenuItem.Click
+    Private Sub USDollarsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles USDollarsToolStripMenuItem.Click
         Call USDollarsToolStrip()
     End Sub
-    Private Sub OtherToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OtherToolStripMenuItem.Click
+    Private Sub OtherToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OtherToolStripMenuItem.Click
         Call OtherToolStrip()
     End Sub
-    Private Sub AddCurrencyToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddCurrencyToolStripMenuItem.Click
+    Private Sub AddCurrencyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddCurrencyToolStripMenuItem.Click
         Call AddCurrencyToolStrip()
     End Sub
-    Private Sub NotepadVisibilityToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotesToolStripMenuItem.Click
+    Private Sub NotesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotesToolStripMenuItem.Click
         Call NotePadToolStrip()
     End Sub
-    Private Sub FormColorToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FormColorToolStripMenuItem.Click
+    Private Sub FormColorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FormColorToolStripMenuItem.Click
         Call FormColorToolStrip()
     End Sub
-    Private Sub FontandFormPropertiesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontToolStripMenuItem1.Click
+    Private Sub FontToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontToolStripMenuItem.Click
         Call FontToolStrip()
     End Sub
-    Private Sub HowDoIToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem1.Click
+    Private Sub HelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem.Click
         Call HelpToolStrip()
     End Sub
-    Private Sub AboutRalbeRelCalculatorToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutRalbeRelCalculatorToolStripMenuItem.Click
+    Private Sub AboutRalbeRelCalculatorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutRalbeRelCalculatorToolStripMenuItem.Click
         Call AboutToolStrip()
     End Sub
-    Private Sub OpacityToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpacityToolStripMenuItem1.Click
+    Private Sub OpacityToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpacityToolStripMenuItem.Click
         Call OpacityToolStrip()
     End Sub
-    Private Sub CloseToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click
+    Private Sub CloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click
         Me.Close()
     End Sub
-    Private Sub OverrideToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OverrideToolStripMenuItem1.Click
+    Private Sub OverrideToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OverrideToolStripMenuItem.Click
         Call Formulas()
     End Sub
     ''' <summary>
@@ -402,16 +402,16 @@ Partial Public Class RalbeRelCalculator
     ''' Argument selects what to restore, following the menu names: 1 inputs, 2 notes, 3 customized
     ''' form, 0 all.
     ''' </summary>
-    Private Sub RevertInputsStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RevertInputsStripMenuItem1.Click
+    Private Sub RevertInputsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RevertInputsToolStripMenuItem.Click
         Call RevertToSaved(1)
     End Sub
-    Private Sub RevertNotesToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RevertNotesToolStripMenuItem4.Click
+    Private Sub RevertNotesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RevertNotesToolStripMenuItem.Click
         Call RevertToSaved(2)
     End Sub
-    Private Sub RevertCustomizedFormToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RevertCustomizedFormToolStripMenuItem3.Click
+    Private Sub RevertCustomizedFormToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RevertCustomizedFormToolStripMenuItem.Click
         Call RevertToSaved(3)
     End Sub
-    Private Sub RevertAllToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RevertAllToolStripMenuItem1.Click
+    Private Sub RevertAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RevertAllToolStripMenuItem.Click
         Call RevertToSaved(0)
     End Sub
     ''' <summary>
@@ -421,10 +421,10 @@ Partial Public Class RalbeRelCalculator
     Private Sub SaveInputsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveInputsToolStripMenuItem.Click
         Call SaveSettings(1)
     End Sub
-    Private Sub SaveNotesToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveNotesToolStripMenuItem5.Click
+    Private Sub SaveNotesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveNotesToolStripMenuItem.Click
         Call SaveSettings(2)
     End Sub
-    Private Sub SaveCustomizedFormToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
+    Private Sub SaveCustomizedFormToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveCustomizedFormToolStripMenuItem.Click
         Call SaveSettings(3)
     End Sub
     Private Sub SaveAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAllToolStripMenuItem.Click

@@ -178,30 +178,30 @@ Partial Class RalbeRelCalculator
         Me.MetricToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveCurrentSettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveInputsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SaveNotesToolStripMenuItem5 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SaveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SaveNotesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SaveCustomizedFormToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator7 = New System.Windows.Forms.ToolStripSeparator()
         Me.SaveAllToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RevertToSavedSettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RevertInputsStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RevertNotesToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RevertCustomizedFormToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RevertInputsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RevertNotesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RevertCustomizedFormToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator6 = New System.Windows.Forms.ToolStripSeparator()
-        Me.RevertAllToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RevertAllToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator()
         Me.PrintToMSNotePadToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripDropDownButton3 = New System.Windows.Forms.ToolStripDropDownButton()
-        Me.FontToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.OpacityToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FontToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OpacityToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FormColorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NotesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripDropDownButton2 = New System.Windows.Forms.ToolStripDropDownButton()
         Me.AboutRalbeRelCalculatorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HelpToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator()
         Me.CloseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripDropDownButton10 = New System.Windows.Forms.ToolStripDropDownButton()
-        Me.OverrideToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OverrideToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CurrencyStatus = New System.Windows.Forms.ToolStripStatusLabel()
         Me.MeasureStatus = New System.Windows.Forms.ToolStripStatusLabel()
         Me.NozzlePowerStatusLabel = New System.Windows.Forms.ToolStripStatusLabel()
@@ -789,42 +789,42 @@ Partial Class RalbeRelCalculator
         Me.UnitsOfMeasureToolStripMenuItem.Text = "Units of Measure"
         Me.EnglishToolStripMenuItem.Text = "English"
         Me.MetricToolStripMenuItem.Text = "Metric"
-        Me.SaveCurrentSettingsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SaveInputsToolStripMenuItem, Me.SaveNotesToolStripMenuItem5, Me.SaveToolStripMenuItem, Me.ToolStripSeparator7, Me.SaveAllToolStripMenuItem})
+        Me.SaveCurrentSettingsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SaveInputsToolStripMenuItem, Me.SaveNotesToolStripMenuItem, Me.SaveCustomizedFormToolStripMenuItem, Me.ToolStripSeparator7, Me.SaveAllToolStripMenuItem})
         Me.SaveCurrentSettingsToolStripMenuItem.Text = "Save Current Settings"
         Me.SaveInputsToolStripMenuItem.Text = "Save Inputs"
-        Me.SaveNotesToolStripMenuItem5.Text = "Save Notes"
-        Me.SaveToolStripMenuItem.Text = "Save Customized Form"
+        Me.SaveNotesToolStripMenuItem.Text = "Save Notes"
+        Me.SaveCustomizedFormToolStripMenuItem.Text = "Save Customized Form"
         Me.SaveAllToolStripMenuItem.Text = "Save All"
-        Me.RevertToSavedSettingsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RevertInputsStripMenuItem1, Me.RevertNotesToolStripMenuItem4, Me.RevertCustomizedFormToolStripMenuItem3, Me.ToolStripSeparator6, Me.RevertAllToolStripMenuItem1})
+        Me.RevertToSavedSettingsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RevertInputsToolStripMenuItem, Me.RevertNotesToolStripMenuItem, Me.RevertCustomizedFormToolStripMenuItem, Me.ToolStripSeparator6, Me.RevertAllToolStripMenuItem})
         Me.RevertToSavedSettingsToolStripMenuItem.Text = "Revert To Saved Settings"
-        Me.RevertInputsStripMenuItem1.Text = "Revert Inputs"
-        Me.RevertNotesToolStripMenuItem4.Text = "Revert Notes"
-        Me.RevertCustomizedFormToolStripMenuItem3.Text = "Revert Customized Form"
-        Me.RevertAllToolStripMenuItem1.Text = "Revert All"
+        Me.RevertInputsToolStripMenuItem.Text = "Revert Inputs"
+        Me.RevertNotesToolStripMenuItem.Text = "Revert Notes"
+        Me.RevertCustomizedFormToolStripMenuItem.Text = "Revert Customized Form"
+        Me.RevertAllToolStripMenuItem.Text = "Revert All"
         Me.PrintToMSNotePadToolStripMenuItem.Text = "Print to MS NotePad"
         '
         'ToolStripDropDownButton3
         '
-        Me.ToolStripDropDownButton3.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FontToolStripMenuItem1, Me.OpacityToolStripMenuItem1, Me.FormColorToolStripMenuItem, Me.NotesToolStripMenuItem})
+        Me.ToolStripDropDownButton3.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FontToolStripMenuItem, Me.OpacityToolStripMenuItem, Me.FormColorToolStripMenuItem, Me.NotesToolStripMenuItem})
         Me.ToolStripDropDownButton3.Text = "Customize"
-        Me.FontToolStripMenuItem1.Text = "Font"
-        Me.OpacityToolStripMenuItem1.Text = "Opacity"
+        Me.FontToolStripMenuItem.Text = "Font"
+        Me.OpacityToolStripMenuItem.Text = "Opacity"
         Me.FormColorToolStripMenuItem.Text = "Form Color"
         Me.NotesToolStripMenuItem.Text = "Notes"
         '
         'ToolStripDropDownButton2
         '
-        Me.ToolStripDropDownButton2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutRalbeRelCalculatorToolStripMenuItem, Me.HelpToolStripMenuItem1, Me.ToolStripSeparator5, Me.CloseToolStripMenuItem})
+        Me.ToolStripDropDownButton2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutRalbeRelCalculatorToolStripMenuItem, Me.HelpToolStripMenuItem, Me.ToolStripSeparator5, Me.CloseToolStripMenuItem})
         Me.ToolStripDropDownButton2.Text = "Help"
         Me.AboutRalbeRelCalculatorToolStripMenuItem.Text = "About RalbeRel Calculator"
-        Me.HelpToolStripMenuItem1.Text = "Help"
+        Me.HelpToolStripMenuItem.Text = "Help"
         Me.CloseToolStripMenuItem.Text = "Close"
         '
         'ToolStripDropDownButton10
         '
-        Me.ToolStripDropDownButton10.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OverrideToolStripMenuItem1})
+        Me.ToolStripDropDownButton10.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OverrideToolStripMenuItem})
         Me.ToolStripDropDownButton10.Text = "Override"
-        Me.OverrideToolStripMenuItem1.Text = "Override"
+        Me.OverrideToolStripMenuItem.Text = "Override"
         '
         'Status labels
         '

@@ -1,10 +1,10 @@
 Partial Public Class RalbeRelCalculator
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents SaveNotesToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveNotesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RevertToSavedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RevertCustomizedFormToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RevertNotesToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RevertCustomizedFormToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RevertNotesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents AveragePanel As System.Windows.Forms.Panel
     Friend WithEvents FairPanel As System.Windows.Forms.Panel
@@ -12,12 +12,12 @@ Partial Public Class RalbeRelCalculator
     Friend WithEvents PoorPanel As System.Windows.Forms.Panel
     Friend WithEvents ExcellentPanel As System.Windows.Forms.Panel
     Friend WithEvents ToolStripDropDownButton10 As System.Windows.Forms.ToolStripDropDownButton
-    Friend WithEvents OverrideToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OverrideToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents InvalidONCombo As System.Windows.Forms.Label
     Friend WithEvents AF_OB As System.Windows.Forms.Label
     Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents RevertInputsStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RevertAllToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RevertInputsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RevertAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SaveInputsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SaveAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -10,7 +10,7 @@ Public Class FeedRateTests
         W.Pressure.Text = "60000"
         W.Abrasive.Text = "1"
         W.OrificeNumberComboBox.Text = "1"
-        W.OverrideToolStripMenuItem1.PerformClick()
+        W.OverrideToolStripMenuItem.PerformClick()
         Return W
     End Function
 

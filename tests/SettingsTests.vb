@@ -15,7 +15,7 @@ Public Class SettingsTests
         W.Thickness.Text = "2"
         W.ONComboBox.SelectedIndex = 6
         Raise(W.Fair)
-        W.RevertInputsStripMenuItem1.PerformClick()
+        W.RevertInputsToolStripMenuItem.PerformClick()
         Assert.True(W.Metric.Checked)
         Assert.Equal("Titanium", W.MatType.Text)
         Assert.Equal("30", W.Thickness.Text)
@@ -28,10 +28,10 @@ Public Class SettingsTests
     Sub RevertNotesLeavesTheInputsAlone()
         Dim W = NewWindow()
         W.NotePad.Text = "kept"
-        W.SaveNotesToolStripMenuItem5.PerformClick()
+        W.SaveNotesToolStripMenuItem.PerformClick()
         W.NotePad.Text = "changed"
         W.Thickness.Text = "3"
-        W.RevertNotesToolStripMenuItem4.PerformClick()
+        W.RevertNotesToolStripMenuItem.PerformClick()
         Assert.Equal("kept", W.NotePad.Text)
         Assert.Equal("3", W.Thickness.Text)
     End Sub
@@ -56,9 +56,9 @@ Public Class SettingsTests
         Assert.True(W.Width > Width)
         W.NotesToolStripMenuItem.PerformClick()
         Assert.Equal(Width, W.Width)
-        W.OpacityToolStripMenuItem1.PerformClick()
+        W.OpacityToolStripMenuItem.PerformClick()
         Assert.Equal(0.8, W.Opacity, 2)
-        W.OpacityToolStripMenuItem1.PerformClick()
+        W.OpacityToolStripMenuItem.PerformClick()
         Assert.Equal(1.0, W.Opacity, 2)
     End Sub
 
