@@ -14,7 +14,7 @@ Partial Public Class RalbeRelCalculator
 
         Dim Maxlength As Integer
         Dim Count As Integer
-        Dim check As Integer = 0
+        Dim DotCount As Integer = 0
 
         With Me
             MaxLength = Len(.Thickness.Text)
@@ -31,10 +31,10 @@ Partial Public Class RalbeRelCalculator
                     Exit Sub
 
                 ElseIf Microsoft.VisualBasic.Right(Microsoft.VisualBasic.Left(.Thickness.Text, Count), 1) = "." Then
-                    check = check + 1
+                    DotCount = DotCount + 1
                 End If
 
-                If check > 1 Then
+                If DotCount > 1 Then
 
                     .Thickness.Text = Microsoft.VisualBasic.Left(.Thickness.Text, MaxLength - 1)
                     Exit Sub
@@ -44,7 +44,7 @@ Partial Public Class RalbeRelCalculator
 
             Next Count
 
-            check = 0
+            DotCount = 0
 
 
             ' A lone dot, empty text or a zero value stops here. Thickness1 keeps its last
@@ -193,7 +193,7 @@ Partial Public Class RalbeRelCalculator
         Dim MaxLength As Decimal
         Dim count As Integer
         Dim DividerCount As Integer
-        Dim DecimalCheck As Integer
+        Dim DotCount As Integer
         Dim SlashPosition As Integer
 
 
@@ -203,7 +203,7 @@ Partial Public Class RalbeRelCalculator
 
             DividerCount = 0
             SlashPosition = 0
-            DecimalCheck = 0
+            DotCount = 0
 
             For count = 1 To MaxLength
 
@@ -229,16 +229,16 @@ Partial Public Class RalbeRelCalculator
                 End If
 
                 If Microsoft.VisualBasic.Right(Microsoft.VisualBasic.Left(.ONComboBox.Text, count), 1) = "." Then
-                    DecimalCheck = DecimalCheck + 1
+                    DotCount = DotCount + 1
                 End If
 
-                If DecimalCheck > 2 Then
+                If DotCount > 2 Then
                     .ONComboBox.Text = Microsoft.VisualBasic.Left(.ONComboBox.Text, MaxLength - 1)
                     Exit Sub
 
                 End If
 
-                If DecimalCheck > 1 And DividerCount = 0 Then
+                If DotCount > 1 And DividerCount = 0 Then
                     .ONComboBox.Text = Microsoft.VisualBasic.Left(.ONComboBox.Text, MaxLength - 1)
                     Exit Sub
 
@@ -251,15 +251,15 @@ Partial Public Class RalbeRelCalculator
                 Exit Sub
             End If
 
-            DecimalCheck = 0
+            DotCount = 0
 
             ' Counts dots only in the nozzle part, after the slash.
             For count = SlashPosition + 1 To MaxLength
                 If Microsoft.VisualBasic.Right(Microsoft.VisualBasic.Left(.ONComboBox.Text, count), 1) = "." Then
-                    DecimalCheck = DecimalCheck + 1
+                    DotCount = DotCount + 1
                 End If
 
-                If DecimalCheck > 1 Then
+                If DotCount > 1 Then
                     .ONComboBox.Text = Microsoft.VisualBasic.Left(.ONComboBox.Text, MaxLength - 1)
                     Exit Sub
                 End If
@@ -272,7 +272,7 @@ Partial Public Class RalbeRelCalculator
 
         Dim Maxlength As Integer
         Dim Count As Integer
-        Dim check As Integer = 0
+        Dim DotCount As Integer = 0
 
         With Me
             MaxLength = Len(.Pressure.Text)
@@ -286,10 +286,10 @@ Partial Public Class RalbeRelCalculator
                     Exit Sub
 
                 ElseIf Microsoft.VisualBasic.Right(Microsoft.VisualBasic.Left(.Pressure.Text, Count), 1) = "." Then
-                    check = check + 1
+                    DotCount = DotCount + 1
                 End If
 
-                If check > 1 Then
+                If DotCount > 1 Then
                     .Pressure.Text = Microsoft.VisualBasic.Left(.Pressure.Text, MaxLength - 1)
                     Exit Sub
 
@@ -311,7 +311,7 @@ Partial Public Class RalbeRelCalculator
 
         Dim Maxlength As Integer
         Dim Count As Integer
-        Dim check As Integer = 0
+        Dim DotCount As Integer = 0
 
         With Me
             MaxLength = Len(.Abrasive.Text)
@@ -326,10 +326,10 @@ Partial Public Class RalbeRelCalculator
 
 
                 ElseIf Microsoft.VisualBasic.Right(Microsoft.VisualBasic.Left(.Abrasive.Text, Count), 1) = "." Then
-                    check = check + 1
+                    DotCount = DotCount + 1
                 End If
 
-                If check > 1 Then
+                If DotCount > 1 Then
 
                     .Abrasive.Text = Microsoft.VisualBasic.Left(.Abrasive.Text, MaxLength - 1)
                     Exit Sub
