@@ -3,7 +3,7 @@ Partial Class RalbeRelCalculator
 
     Friend WithEvents InchesPerHourLabel As System.Windows.Forms.Label
     Friend WithEvents CostPerInchLabel As System.Windows.Forms.Label
-    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents HourlyCostsLabel As System.Windows.Forms.Label
     Friend WithEvents CuttingWaterLabel As System.Windows.Forms.Label
     Friend WithEvents Excellent As System.Windows.Forms.RadioButton
     Friend WithEvents Good As System.Windows.Forms.RadioButton

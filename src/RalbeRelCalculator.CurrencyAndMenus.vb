@@ -1,7 +1,7 @@
 Imports System.Math
 Partial Public Class RalbeRelCalculator
     Inherits System.Windows.Forms.Form
-#Region "Main Calculations"
+#Region "Currency, Units, Font, Notes and Pictures"
 
     Private Sub USDollar_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles USDollar.CheckedChanged
         'All the following happens if the user wants to use US Dollars as the Common Standard

@@ -147,7 +147,7 @@ Partial Class RalbeRelCalculator
         Me.CuttingFeedrate5 = New System.Windows.Forms.Label()
         Me.FRLabel5 = New System.Windows.Forms.Label()
         Me.Panel6 = New System.Windows.Forms.Panel()
-        Me.Label43 = New System.Windows.Forms.Label()
+        Me.HourlyCostsLabel = New System.Windows.Forms.Label()
         Me.Label20 = New System.Windows.Forms.Label()
         Me.RPCost = New System.Windows.Forms.Label()
         Me.Label32 = New System.Windows.Forms.Label()
@@ -663,15 +663,15 @@ Partial Class RalbeRelCalculator
         'Panel6
         '
         Me.Panel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel6.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label43, Me.Label20, Me.RPCost, Me.Label32, Me.EnergyCost, Me.Label34, Me.WaterCost, Me.Label45, Me.AbrasiveCost, Me.Label49, Me.LandO, Me.CostPerHourLabel, Me.CostPerHour, Me.InchesPerHourLabel, Me.InchesPerHour, Me.CostPerInchLabel, Me.CostPerInch, Me.CostsButton})
+        Me.Panel6.Controls.AddRange(New System.Windows.Forms.Control() {Me.HourlyCostsLabel, Me.Label20, Me.RPCost, Me.Label32, Me.EnergyCost, Me.Label34, Me.WaterCost, Me.Label45, Me.AbrasiveCost, Me.Label49, Me.LandO, Me.CostPerHourLabel, Me.CostPerHour, Me.InchesPerHourLabel, Me.InchesPerHour, Me.CostPerInchLabel, Me.CostPerInch, Me.CostsButton})
         Me.Panel6.Location = New System.Drawing.Point(10, 420)
         Me.Panel6.Size = New System.Drawing.Size(750, 110)
         '
-        'Label43
+        'HourlyCostsLabel
         '
-        Me.Label43.AutoSize = True
-        Me.Label43.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.Label43.Location = New System.Drawing.Point(10, 5)
+        Me.HourlyCostsLabel.AutoSize = True
+        Me.HourlyCostsLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.HourlyCostsLabel.Location = New System.Drawing.Point(10, 5)
         '
         'Label20
         '

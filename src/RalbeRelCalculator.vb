@@ -369,7 +369,7 @@ Partial Public Class RalbeRelCalculator
         InchesPerHourLabel.Text = Replace(Units(0), "in", "inch") & " / Hour"
         CostPerInchLabel.Text = "Cost / " & Replace(Units(0), "in", "inch") & Currency
         CostPerHourLabel.Text = "Cost / Hour" & Currency
-        Label43.Text = "Hourly Costs" & Currency
+        HourlyCostsLabel.Text = "Hourly Costs" & Currency
         With Costs
             .WaterCostLabel.Text = "Water (per " & Units(5) & ")"
             .AbrasiveLabel.Text = "Abrasive (per " & Units(6) & ")"
