@@ -103,13 +103,7 @@ Partial Public Class RalbeRelCalculator
             .BackColor = Me.BackColor
             .Show()
             .HOLDchanges.Text = "False"
-            .PumpRP1.Text = .PumpRP.Text
-            .PumpGPM1.Text = .PumpGPM.Text
-            .HeadRP1.Text = .HeadRP.Text
-            .LandO1.Text = .LandO.Text
-            .Energy1.Text = .Energy.Text
-            .WaterCost1.Text = .WaterCost.Text
-            .Abrasive1.Text = .Abrasive.Text
+            .KeepValues()
         End With
     End Sub
 
