@@ -44,7 +44,6 @@ Partial Public Class RalbeRelCalculator
 
             Next Count
 
-            DotCount = 0
 
 
             ' A lone dot, empty text or a zero value stops here. Thickness1 keeps its last
